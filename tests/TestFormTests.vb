@@ -1,5 +1,3 @@
-Imports System.Data
-Imports System.IO
 Imports CollisionTest
 Imports MicroFour.StrataFrame.Data
 Imports Microsoft.Data.Sqlite
